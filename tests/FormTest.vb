@@ -1,0 +1,59 @@
+Imports Mono.Data.Sqlite
+Imports SyneRix.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Each test gets a new database from the schema in a folder of its own, and the program's forms
+' as the program itself makes them (My.Forms); what a test leaves open is closed after it.
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+
+    Protected Sub New()
+        IO.Directory.CreateDirectory(Folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        SyneRix.Module1._conn = Nothing
+        SyneRix.Module1.ConnectDatabase()
+    End Sub
+
+    Friend ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ' Runs an action and closes each message box that it shows; returns how many it showed.
+    Protected Shared Function Confirm(ByVal action As Action) As Integer
+        Dim shown As Integer = 0
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                           shown += 1
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
+    Protected Sub Seed(ByVal sql As String, ParamArray values() As Object)
+        Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "banOII.accdb"))
+            conn.Open()
+            Using cmd As New SqliteCommand(sql, conn)
+                For Each value As Object In values
+                    cmd.Parameters.Add(New SqliteParameter With {.Value = value})
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
