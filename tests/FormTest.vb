@@ -39,6 +39,13 @@ Public MustInherit Class FormTest
         Return shown
     End Function
 
+    ' Makes a grid row current and raises the grid's CellClick (or another cell event) for it.
+    Protected Shared Sub ClickRow(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal handler As String = "OnCellClick")
+        Dim cell As DataGridViewCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        grid.CurrentCell = cell
+        GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, row)})
+    End Sub
+
     Protected Sub Seed(ByVal sql As String, ParamArray values() As Object)
         Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "banOII.accdb"))
             conn.Open()
