@@ -58,6 +58,7 @@ Public Class Fmpay
         Dim dt As New DataTable
         da.Fill(dt)
         If dt.Rows.Count > 0 Then
+            Me.TextBox5.Text = dt.Rows(0)("pay_id")
             Me.TextBox2.Text = dt.Rows(0)("staff_mane")
             Me.TextBox3.Text = dt.Rows(0)("mem_mane")
             Me.DateTimePicker1.Text = dt.Rows(0)("pay_date")

@@ -193,6 +193,7 @@ Public Class Fmservice
         ' Assigning a null column value to a Text property raises an exception, so every listed
         ' column must hold a value.
         If dt.Rows.Count > 0 Then
+            Tid.Text = dt.Rows(0).Item("ser_id")
             Combostaff.Text = dt.Rows(0).Item("staff_name")
             Combomember.Text = dt.Rows(0).Item("mem_id")
             TextBoxname.Text = dt.Rows(0).Item("mem_name")
