@@ -19,9 +19,10 @@ Module Module1
         End If
     End Sub
 
-    ' A date as text that reads back as the same date in the current culture.
+    ' A date as text as the date pickers show it, so that it reads back as the same date in the
+    ' current culture, through CDate and through a picker's Text alike.
     Public Function dateInsql(ByVal d As Date) As String
-        Return d.ToShortDateString()
+        Return d.ToLongDateString()
     End Function
 
     ' The body of an Access date literal #month/day/year#.
