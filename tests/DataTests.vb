@@ -1,18 +1,6 @@
 Public Class DataTests
     Inherits FormTest
 
-    Private Sub LogIn(ByVal user As String, ByVal password As String)
-        Dim login = Forms.Fmlogin
-        login.Show()
-        login.Textues.Text = user
-        login.Textpass.Text = password
-        login.Blogin.PerformClick()
-    End Sub
-
-    Private Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
-    End Function
-
     <Fact>
     Public Sub MainScreenSearchesMembersRunsItsClockAndOpensTheMenus()
         Seed("INSERT INTO member (mem_id2, mem_f_name) VALUES (?, ?)", "M001", "Anan")
@@ -30,10 +18,7 @@ Public Class DataTests
         main.ToolStripButton1.PerformClick()
         Assert.Equal(2, Column(main.DataGridView1, "mem_id2").Length)
 
-        Dim until As Date = Now.AddSeconds(1)
-        Do While Now < until
-            Application.DoEvents()
-        Loop
+        Pump(1)
         Assert.Matches("^\d\d:\d\d:\d\d$", main.lbl_time.Text)
 
         main.menu_data.PerformClick()

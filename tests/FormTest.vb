@@ -23,6 +23,14 @@ Public MustInherit Class FormTest
         End Get
     End Property
 
+    Protected Sub LogIn(ByVal user As String, ByVal password As String)
+        Dim login = Forms.Fmlogin
+        login.Show()
+        login.Textues.Text = user
+        login.Textpass.Text = password
+        login.Blogin.PerformClick()
+    End Sub
+
     ' Runs an action and closes each message box that it shows; returns how many it showed.
     Protected Shared Function Confirm(ByVal action As Action) As Integer
         Dim shown As Integer = 0
@@ -45,6 +53,18 @@ Public MustInherit Class FormTest
         grid.CurrentCell = cell
         GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, row)})
     End Sub
+
+    ' Lets the forms' timers run for a while.
+    Protected Shared Sub Pump(ByVal seconds As Double)
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do While Now < until
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    Protected Shared Function Column(ByVal grid As DataGridView, ByVal name As String) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
+    End Function
 
     Protected Sub Seed(ByVal sql As String, ParamArray values() As Object)
         Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "banOII.accdb"))
