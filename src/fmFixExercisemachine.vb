@@ -19,7 +19,7 @@ Public Class fmFixExercisemachine
         Me.Hide()
     End Sub
     Private Sub resetForm()
-        For Each ctrl As Control In Panel1.Controls
+        For Each ctrl As Control In GroupBox1.Controls
             If TypeOf ctrl Is TextBox Then
                 ctrl.Text = Nothing
             End If
