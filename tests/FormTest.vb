@@ -66,6 +66,11 @@ Public MustInherit Class FormTest
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
     End Function
 
+    ' The rows that a report form hands its report viewer.
+    Protected Shared Function ReportRows(ByVal viewer As Microsoft.Reporting.WinForms.ReportViewer, ByVal name As String) As String()
+        Return CType(viewer.LocalReport.DataSources(0).Value, Data.DataTable).Rows.Cast(Of Data.DataRow)().Select(Function(r) CStr(r(name))).ToArray()
+    End Function
+
     Protected Sub Seed(ByVal sql As String, ParamArray values() As Object)
         Using conn As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "banOII.accdb"))
             conn.Open()

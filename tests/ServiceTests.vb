@@ -1,14 +1,8 @@
-Imports System.Data
-
 Public Class ServiceTests
     Inherits FormTest
 
     Private Shared Function Items(ByVal box As ComboBox) As String()
         Return box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)).ToArray()
-    End Function
-
-    Private Shared Function ReportRows(ByVal viewer As Microsoft.Reporting.WinForms.ReportViewer, ByVal name As String) As String()
-        Return CType(viewer.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(name))).ToArray()
     End Function
 
     Private Shared ReadOnly Started As String = New Date(2026, 1, 1).ToLongDateString()
