@@ -28,7 +28,7 @@ Namespace Global.Microsoft.Reporting.WinForms
     Public Class ReportViewer
         Inherits System.Windows.Forms.UserControl
 
-        Private ReadOnly grid As New System.Windows.Forms.DataGridView With {.Dock = System.Windows.Forms.DockStyle.Fill, .ReadOnly = True}
+        Private ReadOnly grid As New System.Windows.Forms.DataGridView With {.Dock = System.Windows.Forms.DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
 
         Public Property ProcessingMode As ProcessingMode
         Public ReadOnly Property LocalReport As New LocalReport
