@@ -28,7 +28,7 @@ Namespace Global.System.Data.OleDb
             Database = New SqliteConnection("Data Source=" & file)
             Database.Open()
             If isNew Then
-                Dim schema As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, IO.Path.GetFileNameWithoutExtension(file) & ".sql")
+                Dim schema As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(OleDbConnection).Assembly.Location), IO.Path.GetFileNameWithoutExtension(file) & ".sql")
                 Using cmd As New SqliteCommand(IO.File.ReadAllText(schema), Database)
                     cmd.ExecuteNonQuery()
                 End Using
