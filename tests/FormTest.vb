@@ -66,6 +66,11 @@ Public MustInherit Class FormTest
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
     End Function
 
+    ' What a list shows, item by item.
+    Protected Shared Function Items(ByVal box As ComboBox) As String()
+        Return box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)).ToArray()
+    End Function
+
     ' The rows that a report form hands its report viewer.
     Protected Shared Function ReportRows(ByVal viewer As Microsoft.Reporting.WinForms.ReportViewer, ByVal name As String) As String()
         Return CType(viewer.LocalReport.DataSources(0).Value, Data.DataTable).Rows.Cast(Of Data.DataRow)().Select(Function(r) CStr(r(name))).ToArray()

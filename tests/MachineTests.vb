@@ -59,7 +59,7 @@ Public Class MachineTests
         Seed("INSERT INTO Exercisemachine (exre_id, ex_name) VALUES (?, ?)", "EX02", "Bike")
         Dim repairs = Forms.fmFixExercisemachine
         repairs.Show()
-        Assert.Equal({"EX01", "EX02"}, repairs.Comboex1.Items.Cast(Of Object)().Select(Function(i) repairs.Comboex1.GetItemText(i)).ToArray())
+        Assert.Equal({"EX01", "EX02"}, Items(repairs.Comboex1))
         repairs.Comboex1.SelectedIndex = 1
         Assert.Equal("Bike", repairs.TextBox2.Text)
         repairs.combobox3.Text = "ส่งศูนย์ซ่อม"

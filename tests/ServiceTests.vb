@@ -1,10 +1,6 @@
 Public Class ServiceTests
     Inherits FormTest
 
-    Private Shared Function Items(ByVal box As ComboBox) As String()
-        Return box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)).ToArray()
-    End Function
-
     Private Shared ReadOnly Started As String = New Date(2026, 1, 1).ToLongDateString()
 
     ' Picks a list item as a user does, so that the list's SelectedIndexChanged runs.
