@@ -11,12 +11,12 @@ Public Class Fmlogin
     Private Sub Blogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Blogin.Click
         Dim inputuser As String = Textues.Text.Trim()
         Dim userpassword As String = Textpass.Text.Trim()
-        Dim sql As String = "SELECT * FROM Owner WHERE owner_user=? and owner_pass=?"
+        Dim sql As String = "SELECT * FROM Owner WHERE owner_user=?"
         Dim conn As New OleDbDataAdapter(sql, _conn)
         conn.SelectCommand.Parameters.AddWithValue("?", inputuser)
-        conn.SelectCommand.Parameters.AddWithValue("?", userpassword)
         Dim dt As New DataTable
         conn.Fill(dt)
+        keepPassword(dt, "owner_pass", userpassword)
         If dt.Rows.Count > 0 Then
             usertype = "onwer"
             username = dt.Rows(0).Item("owner_user")
@@ -25,12 +25,12 @@ Public Class Fmlogin
             Main_from.Show()
             Me.Hide()
         Else
-            sql = "SELECT * FROM staff WHERE staf_user=? and staff_pass=?"
+            sql = "SELECT * FROM staff WHERE staf_user=?"
             conn = New OleDbDataAdapter(sql, _conn)
             conn.SelectCommand.Parameters.AddWithValue("?", inputuser)
-            conn.SelectCommand.Parameters.AddWithValue("?", userpassword)
             dt = New DataTable
             conn.Fill(dt)
+            keepPassword(dt, "staff_pass", userpassword)
             If dt.Rows.Count > 0 Then
                 usertype = "staff"
                 username = dt.Rows(0).Item("staf_user")

@@ -203,7 +203,6 @@ Partial Class Fmowner
         Me.Textownerpass.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Textownerpass.Font = New System.Drawing.Font("AngsanaUPC", 13.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.Textownerpass.Location = New System.Drawing.Point(756, 38)
-        Me.Textownerpass.Multiline = True
         Me.Textownerpass.Name = "Textownerpass"
         Me.Textownerpass.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.Textownerpass.Size = New System.Drawing.Size(217, 27)

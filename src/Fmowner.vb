@@ -45,7 +45,7 @@ Public Class Fmowner
             cmd = New OleDbCommand(sql, _conn)
         End If
         cmd.Parameters.AddWithValue("@owner_user", owner_user)
-        cmd.Parameters.AddWithValue("@owner_pass", owner_pass)
+        cmd.Parameters.AddWithValue("@owner_pass", hashPassword(owner_pass))
         cmd.Parameters.AddWithValue("@owner_f_name", owner_f_name)
         cmd.Parameters.AddWithValue("@owner_l_name", owner_l_name)
         Dim User_ID As OleDbParameter = cmd.Parameters.AddWithValue("@owner_id", owner_id)

@@ -8,4 +8,4 @@ CREATE TABLE count_member (co_id INTEGER PRIMARY KEY AUTOINCREMENT, ser_id TEXT,
 CREATE TABLE Service (ser_id INTEGER PRIMARY KEY AUTOINCREMENT, staff_name TEXT, mem_id TEXT, mem_name TEXT, mem_lname TEXT, ser_tye TEXT, ser_price TEXT, ser_sdate TEXT, ser_edate TEXT, pay_date TEXT, price INTEGER);
 CREATE TABLE Pay_of_fitness (pay_id INTEGER PRIMARY KEY AUTOINCREMENT, staff_mane TEXT, mem_mane TEXT, pay_date TEXT, pay_price INTEGER);
 CREATE TABLE bin_pay (bin_id INTEGER PRIMARY KEY AUTOINCREMENT, memname TEXT, memlname TEXT, memlsname TEXT, tyeserviec TEXT, datastr TEXT, pice INTEGER, datebin TEXT, staffname TEXT, pay INTEGER);
-INSERT INTO Owner (owner_user, owner_pass, owner_f_name, owner_l_name) VALUES ('admin', 'admin', 'Owner', 'Admin');
+INSERT INTO Owner (owner_user, owner_pass, owner_f_name, owner_l_name) VALUES ('admin', 'PBKDF2$EbDVXT3iuO8iOQDSVc1tNw==$f4+3p+r1O9+cuAts+rE7Ha2eiDj+2Ae5ZT7VMRwUXTo=', 'Owner', 'Admin');

@@ -66,7 +66,7 @@ Public Class fmstaff
         End If
 
         cmd.Parameters.AddWithValue("@staf_user", suser)
-        cmd.Parameters.AddWithValue("@staff_pass", spass)
+        cmd.Parameters.AddWithValue("@staff_pass", hashPassword(spass))
         cmd.Parameters.AddWithValue("@staff_f_name", sname)
         cmd.Parameters.AddWithValue("@staff_l_name", slname)
         cmd.Parameters.AddWithValue("@staff_gender", sgender)

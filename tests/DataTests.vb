@@ -70,6 +70,8 @@ Public Class DataTests
         owners.Textowner_l_name.Text = "Noi"
         Assert.Equal(1, Confirm(AddressOf owners.btsave1.PerformClick))
         Assert.Equal({"Owner", "Nid"}, Column(owners.Gdowner, "owner_f_name"))
+        Assert.False(owners.Textownerpass.Multiline)
+        Assert.All(Column(owners.Gdowner, "owner_pass"), Sub(kept) Assert.StartsWith("PBKDF2$", kept))
 
         ClickRow(owners.Gdowner, 1)
         Assert.Equal("nid", owners.Textownerusername.Text)
@@ -106,6 +108,7 @@ Public Class DataTests
         staff.Textidsaff.Text = "S02"
         Confirm(AddressOf staff.saves2.PerformClick)
         Assert.Equal({"S01", "S02"}, Column(staff.GDst, "id_staff"))
+        Assert.DoesNotContain("pw", Column(staff.GDst, "staff_pass"))
 
         ClickRow(staff.GDst, 0)
         Assert.Equal({"mali", "Suk", "หญิง", "0812345678", "S01"}, {staff.Texts_user.Text, staff.Textslname.Text, staff.Combogen.Text, staff.Textstell.Text, staff.Textidsaff.Text})
