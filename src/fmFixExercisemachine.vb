@@ -57,7 +57,7 @@ Public Class fmFixExercisemachine
    
     Private Sub savee_Click(ByVal sender As Object, ByVal e As EventArgs) Handles savee.Click
         Dim id As String = TextBox1.Text
-        Dim ex_id As String = Comboex1.Text
+        Dim ex_id As String = Comboex1.SelectedValue
         Dim fe_name As String = TextBox2.Text
         Dim fix As String = combobox3.Text
         ' The date is stored as the picker's display text, so its form follows the picker format
@@ -124,7 +124,7 @@ Public Class fmFixExercisemachine
         If dt.Rows.Count > 0 Then
 
             With dt.Rows(0)
-                Comboex1.Text = .Item("ex_id")
+                Comboex1.SelectedValue = .Item("ex_id")
                 TextBox2.Text = .Item("fe_name")
                 TextBox1.Text = .Item("fe_id")
                 combobox3.Text = .Item("fe_fix")

@@ -67,7 +67,7 @@ Public Class MachineTests
         repairs.TextBox5.Text = "Somchai"
         repairs.TextBox6.Text = "1500"
         Confirm(AddressOf repairs.savee.PerformClick)
-        Assert.Equal({"EX02"}, Column(repairs.DataGridView, "ex_id"))
+        Assert.Equal({"2"}, Column(repairs.DataGridView, "ex_id"))
 
         ClickRow(repairs.DataGridView, 0)
         Assert.Equal({"EX02", "Bike", "ส่งศูนย์ซ่อม", "Somchai", "1500"}, {repairs.Comboex1.Text, repairs.TextBox2.Text, repairs.combobox3.Text, repairs.TextBox5.Text, repairs.TextBox6.Text})
