@@ -102,7 +102,8 @@ Public Class FmExercise
 
     Private Sub Bre_Click(sender As Object, e As EventArgs) Handles Bre.Click
 
-        ' This needs a current row in Dex.
+        ' With no current row in Dex there is nothing to remove.
+        If Me.Dex.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = Me.Dex.CurrentRow.Index
         Dim ex_id As Object = Me.Dex.Item("ex_id", i).Value
 

@@ -98,6 +98,7 @@ Public Class Fmpay
     End Sub
 
     Private Sub remove_Click(sender As Object, e As EventArgs) Handles remove.Click
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim idrow As Integer = DataGridView1.CurrentRow.Index
         Dim id As Object = DataGridView1.Item("pay_id", idrow).Value
         Dim cmd As New OleDbCommand

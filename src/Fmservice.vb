@@ -208,6 +208,7 @@ Public Class Fmservice
     End Sub
 
     Private Sub Buttonremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonremove.Click
+        If Datasre.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = Datasre.CurrentRow.Index
         Dim a As Object = Datasre("ser_id", i).Value
         Dim com As OleDb.OleDbCommand = New OleDb.OleDbCommand

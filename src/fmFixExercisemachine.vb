@@ -138,6 +138,7 @@ Public Class fmFixExercisemachine
 
     Private Sub removee_Click(ByVal sender As Object, ByVal e As EventArgs) Handles removee.Click
 
+        If DataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim r As Integer
         r = DataGridView.CurrentRow.Index
 

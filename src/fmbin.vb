@@ -140,7 +140,8 @@ Public Class fmbin
 
    
     Private Sub Buttonremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonremove.Click
-        ' A current row must exist; with an empty grid CurrentRow is Nothing.
+        ' With an empty grid CurrentRow is Nothing, and there is nothing to remove.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim currentIndex As Integer = DataGridView1.CurrentRow.Index
         Dim cellValue As Object = DataGridView1.Item("bin_id", currentIndex).Value
         Dim cmd As New OleDb.OleDbCommand

@@ -155,6 +155,7 @@ Public Class fmcount
     End Sub
 
     Private Sub Buttonremove_Click(sender As Object, e As EventArgs) Handles Buttonremove.Click
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim row As Integer = DataGridView1.CurrentRow.Index
         Dim ddde As Object = DataGridView1.Item("co_id", row).Value
         Dim cmd As New OleDbCommand

@@ -98,6 +98,7 @@ Public Class fmstaff
         Dim cmd As OleDbCommand
         Dim param As OleDbParameter
 
+        If GDst.CurrentRow Is Nothing Then Exit Sub
         Currdr = GDst.CurrentRow.Index
         getid = GDst.Item("staff_id", Currdr).Value
         cmd = New OleDbCommand

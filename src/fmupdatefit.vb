@@ -158,6 +158,7 @@ Public Class fmupdatefit
         resetForm()
     End Sub
     Private Sub Buttonremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonremove.Click
+        If Datasre.CurrentRow Is Nothing Then Exit Sub
         Dim row As Integer = Datasre.CurrentRow.Index
         Dim id As Object = Datasre.Item("ser_id", row).Value
         Dim cmd As OleDbCommand = New OleDbCommand

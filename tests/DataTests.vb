@@ -94,6 +94,7 @@ Public Class DataTests
     Public Sub StaffAreAddedChangedRemovedAndLogInAsStaff()
         Dim staff = Forms.fmstaff
         staff.Show()
+        staff.Btremove2.PerformClick()
         staff.Texts_user.Text = "mali"
         staff.Texts_pass.Text = "pw"
         staff.Textsname.Text = "Mali"

@@ -21,6 +21,7 @@ Public Class MachineTests
     Public Sub MachinesAreAddedChangedSearchedAndRemoved()
         Dim machines = Forms.FmExercise
         machines.Show()
+        machines.Bre.PerformClick()
         For Each code As String In {"EX01", "EX02"}
             machines.Textename.Text = If(code = "EX01", "Treadmill", "Bike")
             machines.Combosta.Text = "พร้อม"
@@ -59,6 +60,7 @@ Public Class MachineTests
         Seed("INSERT INTO Exercisemachine (exre_id, ex_name) VALUES (?, ?)", "EX02", "Bike")
         Dim repairs = Forms.fmFixExercisemachine
         repairs.Show()
+        repairs.removee.PerformClick()
         Assert.Equal({"EX01", "EX02"}, Items(repairs.Comboex1))
         repairs.Comboex1.SelectedIndex = 1
         Assert.Equal("Bike", repairs.TextBox2.Text)

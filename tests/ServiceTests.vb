@@ -39,6 +39,7 @@ Public Class ServiceTests
         Seed("INSERT INTO member (mem_id2, mem_f_name, mem_l_name, mem_start) VALUES (?, ?, ?, ?)", "M002", "Boon", "Ngam", "3/4/2026")
         Dim service = Forms.Fmservice
         service.Show()
+        service.Buttonremove.PerformClick()
         Assert.Equal({"Somchai", "Mali"}, Items(service.Combostaff))
         Assert.Equal({"M001", "M002"}, Items(service.Combomember))
 
@@ -81,10 +82,12 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub RenewalsExtendTheExpiryByAMonthOrAYear()
-        SeedService("M001", "Anan", New Date(2026, 1, 31))
-        SeedService("M002", "Boon", New Date(2026, 6, 1))
         Dim renewal = Forms.fmupdatefit
         renewal.Show()
+        renewal.Buttonremove.PerformClick()
+        SeedService("M001", "Anan", New Date(2026, 1, 31))
+        SeedService("M002", "Boon", New Date(2026, 6, 1))
+        renewal.Buttoncar.PerformClick()
 
         ClickRow(renewal.Datasre, 0)
         Assert.Equal(New Date(2026, 1, 31), renewal.TextBoxup.Value.Date)
@@ -118,6 +121,7 @@ Public Class ServiceTests
         SeedService("M002", "Boon", New Date(2026, 6, 1))
         Dim receipt = Forms.fmbin
         receipt.Show()
+        receipt.Buttonremove.PerformClick()
         Choose(receipt.Combomem, 1)
         Assert.Equal({"M002", "Boon", "Dee", "รายเดือน", "500", "Somchai", "500"},
                      {receipt.Textname.Text, receipt.Textlname.Text, receipt.TextBoxl.Text, receipt.Texttye.Text, receipt.Textpice.Text, receipt.TextBox1.Text, receipt.TextBox2.Text})
@@ -162,6 +166,7 @@ Public Class ServiceTests
         Seed("INSERT INTO staff (staff_f_name) VALUES (?)", "Mali")
         Dim pay = Forms.Fmpay
         pay.Show()
+        pay.remove.PerformClick()
         Assert.Equal({"Somchai", "Mali"}, Items(pay.TextBox2))
         For Each day As Date In {New Date(2026, 4, 5), New Date(2026, 12, 15), New Date(2025, 4, 9)}
             pay.add.PerformClick()
@@ -204,6 +209,7 @@ Public Class ServiceTests
         SeedService("M002", "Boon", New Date(2026, 6, 1))
         Dim count = Forms.fmcount
         count.Show()
+        count.Buttonremove.PerformClick()
         Pump(0.5)
         Assert.Matches("^\d\d:\d\d:\d\d$", count.Texttime.Text)
         For Each day As Date In {New Date(2026, 4, 5), New Date(2026, 12, 15)}
