@@ -202,6 +202,7 @@ Public Class Fmpay
 
     Private Sub listyear()
         Dim min As Integer = 2560
+        cmxy.Items.Clear()
         ' The list runs from 2560 to the current Buddhist-era year, e.g. 2567 in 2024.
         Dim nextyear As Integer = Now.Year + 543
         For i As Integer = min To nextyear

@@ -227,6 +227,7 @@ Public Class fmcount
 
     Private Sub listyear()
         ' 2560 in the Buddhist era is 2017. The list runs up to the current year plus 543.
+        cmxy.Items.Clear()
         Dim startyear As Integer = 2560
         Dim currentyear As Integer = Now.Year + 543
         For i As Integer = startyear To currentyear Step 1

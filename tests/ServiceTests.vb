@@ -177,6 +177,7 @@ Public Class ServiceTests
             Confirm(AddressOf pay.saves.PerformClick)
         Next
         Assert.Equal({"Anan 4", "Anan 12", "Anan 4"}, Column(pay.DataGridView1, "mem_mane"))
+        Assert.Equal(Now.Year + 543 - 2559, pay.cmxy.Items.Count)
         Assert.Equal("Mali", Column(pay.DataGridView1, "staff_mane")(0))
 
         ClickRow(pay.DataGridView1, 1)
@@ -218,6 +219,7 @@ Public Class ServiceTests
             Confirm(AddressOf count.Buttonsave.PerformClick)
         Next
         Assert.Equal({"Boon", "Anan"}, Column(count.DataGridView1, "mem_name"))
+        Assert.Equal(Now.Year + 543 - 2559, count.cmxy.Items.Count)
         Assert.Equal({"M002", "Dee", "รายเดือน", Started, New Date(2026, 6, 1).ToLongDateString()},
                      {CStr(count.DataGridView1("mem_id", 0).Value), CStr(count.DataGridView1("mem_lname", 0).Value), CStr(count.DataGridView1("tye_mem", 0).Value), CStr(count.DataGridView1("stdate1", 0).Value), CStr(count.DataGridView1("enddate1", 0).Value)})
 
