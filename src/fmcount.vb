@@ -108,17 +108,17 @@ Public Class fmcount
         Dim dt As New DataTable()
         da.Fill(dt)
         If (dt.Rows.Count > 0) Then
-            ' CStr throws on DBNull, so any empty column in the row aborts the load.
-            tid.Text = CStr(dt.Rows(0)("co_id"))
-            Combomem.Text = CStr(dt.Rows(0)("ser_id"))
-            Textname12.Text = CStr(dt.Rows(0)("mem_name"))
-            Textlname.Text = CStr(dt.Rows(0)("mem_lname"))
-            Textstname1.Text = CStr(dt.Rows(0)("tye_mem"))
-            date1.Text = CStr(dt.Rows(0)("stdate1"))
-            date2.Text = CStr(dt.Rows(0)("enddate1"))
-            Datecount.Text = CStr(dt.Rows(0)("dayil_date"))
-            Texttime.Text = CStr(dt.Rows(0)("time_mem"))
-            TextBoxid.Text = CStr(dt.Rows(0)("mem_id"))
+            ' Convert.ToString gives an empty column as an empty string.
+            tid.Text = Convert.ToString(dt.Rows(0)("co_id"))
+            Combomem.Text = Convert.ToString(dt.Rows(0)("ser_id"))
+            Textname12.Text = Convert.ToString(dt.Rows(0)("mem_name"))
+            Textlname.Text = Convert.ToString(dt.Rows(0)("mem_lname"))
+            Textstname1.Text = Convert.ToString(dt.Rows(0)("tye_mem"))
+            date1.Text = Convert.ToString(dt.Rows(0)("stdate1"))
+            date2.Text = Convert.ToString(dt.Rows(0)("enddate1"))
+            Datecount.Text = Convert.ToString(dt.Rows(0)("dayil_date"))
+            Texttime.Text = Convert.ToString(dt.Rows(0)("time_mem"))
+            TextBoxid.Text = Convert.ToString(dt.Rows(0)("mem_id"))
         End If
     End Sub
     ''' <summary>

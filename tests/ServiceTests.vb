@@ -242,5 +242,10 @@ Public Class ServiceTests
         ClickRow(count.DataGridView1, 0)
         count.Buttonremove.PerformClick()
         Assert.Equal({"Anan"}, Column(count.DataGridView1, "mem_name"))
+
+        Seed("INSERT INTO count_member (mem_name) VALUES (?)", "Chai")
+        count.Buttoncar.PerformClick()
+        ClickRow(count.DataGridView1, 1)
+        Assert.Equal({"Chai", ""}, {count.Textname12.Text, count.TextBoxid.Text})
     End Sub
 End Class
