@@ -78,7 +78,7 @@ Public Class Fmpay
         If Not String.IsNullOrEmpty(year) Then
             ' Buddhist-era year minus 543 gives the Gregorian year that year() returns, e.g. 2567
             ' becomes 2024.
-            sql = sql + " and year(pay_date) = '" & (year - 543) & "'"
+            sql = sql + " and year(pay_date) = '" & (Val(year) - 543) & "'"
         End If
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, _conn)
         Dim ds As DataTable = New DataTable

@@ -141,9 +141,9 @@ Public Class fmcount
         If Not String.IsNullOrEmpty(year) Then
             strSql = strSql & " and year(dayil_date) = @year"
             ' The year box holds Buddhist-era years; subtracting 543 gives the Gregorian year
-            ' stored in dayil_date, e.g. 2567 becomes 2024. Text that is not numeric makes CDbl
-            ' throw.
-            values.Add(CStr(CDbl(year) - 543))
+            ' stored in dayil_date, e.g. 2567 becomes 2024. Text that is not a number finds no
+            ' year.
+            values.Add(CStr(Val(year) - 543))
         End If
         Dim da As New OleDb.OleDbDataAdapter(strSql, _conn)
         For Each value As Object In values

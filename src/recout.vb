@@ -20,8 +20,9 @@ Public Class recout
         End If
         If Not String.IsNullOrEmpty(year) Then
             ' The year box holds a Buddhist-calendar year; subtracting 543 gives the Gregorian
-            ' year stored in the data, e.g. 2567 becomes 2024. The text must be numeric.
-            sql = sql & " and year(dayil_date) = '" & (year - 543) & "'"
+            ' year stored in the data, e.g. 2567 becomes 2024. Text that is not a number finds
+            ' no year.
+            sql = sql & " and year(dayil_date) = '" & (Val(year) - 543) & "'"
         End If
         Dim da As New OleDb.OleDbDataAdapter(sql, _conn)
         If Not String.IsNullOrEmpty(keyword) Then

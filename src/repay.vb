@@ -22,7 +22,7 @@ Public Class repay
 
         If Not String.IsNullOrEmpty(year) Then
             ' The combo holds Thai-calendar years, so 543 is subtracted, e.g. 2561 becomes 2018.
-            sql = sql + " and year(pay_date) = '" + CStr(CDbl(year) - 543) + "'"
+            sql = sql + " and year(pay_date) = '" + CStr(Val(year) - 543) + "'"
         End If
 
         If Not dtshuch.Format = DateTimePickerFormat.Custom Then
