@@ -37,7 +37,7 @@ Public Class FmExercise
         Dim exre_id As String = Me.Textexid.Text
 
 
-        Dim sql As OleDbCommand = New OleDbCommand
+        Dim sql As OleDbCommand
 
         ' Texteid is hidden and only filled from a grid row, so an empty value means a new record
         ' and anything else updates that ex_id.
@@ -107,9 +107,8 @@ Public Class FmExercise
         Dim i As Integer = Me.Dex.CurrentRow.Index
         Dim ex_id As Object = Me.Dex.Item("ex_id", i).Value
 
-        Dim sql As OleDbCommand = New OleDbCommand
+        Dim sql As OleDbCommand
         Dim delQuery As String = "DELETE * FROM Exercisemachine WHERE ex_id=@ex_id"
-        Dim adapter As New OleDbDataAdapter(delQuery, _conn)
 
 
         sql = New OleDbCommand(delQuery, _conn)

@@ -40,7 +40,7 @@ Public Class Fmmember
         Dim email = TextBoxemail.Text
         Dim start = Datesta.Text
         Dim memid = Textmemid.Text
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
 
         ' An empty hidden Textmid means a new record. It is filled only by clicking a grid row and
         ' is emptied by resetForm, so saving after a reset inserts.
@@ -144,9 +144,8 @@ Public Class Fmmember
         Dim line_number As Integer
         line_number = Dmem.CurrentRow.Index
         Dim idcategory = Dmem.Item("mem_id", line_number).Value
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         Dim sql As String = "DELETE * FROM member WHERE mem_id=@mem_id"
-        Dim da As New OleDbDataAdapter(sql, _conn)
         cmd = New OleDbCommand(sql, _conn)
         With cmd.Parameters.AddWithValue("@mem_id", (idcategory))
             .SourceVersion = DataRowVersion.Original

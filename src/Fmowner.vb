@@ -32,7 +32,7 @@ Public Class Fmowner
         Dim owner_l_name As String
         owner_l_name = Textowner_l_name.Text
 
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         If String.IsNullOrEmpty(owner_id) Then
             Dim sql As String = "insert into Owner(owner_user,owner_pass,owner_f_name,owner_l_name)"
             sql &= "values (@owner_user,@owner_pass,@owner_f_name,@owner_l_name)"
@@ -101,10 +101,9 @@ Public Class Fmowner
 
         Dim owner_id = Gdowner.Item("owner_id", index).Value
 
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
 
         Dim sql As String = "DELETE * FROM Owner WHERE owner_id=@owner_id"
-        Dim adapter As New OleDbDataAdapter(sql, _conn)
         cmd = New OleDbCommand(sql, _conn)
         Dim intUserID As OleDbParameter = cmd.Parameters.AddWithValue("@owner_id", owner_id)
         intUserID.SourceVersion = DataRowVersion.Original

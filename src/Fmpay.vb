@@ -22,7 +22,7 @@ Public Class Fmpay
         ' The picker's formatted display text is what gets stored as pay_date.
         Dim dat As String = DateTimePicker1.Text
         Dim pri As String = TextBox1.Text
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         ' An empty hidden TextBox5 means a new payment, so the row is inserted; otherwise the row
         ' with that pay_id is updated.
         If String.IsNullOrEmpty(idd) Then
@@ -101,9 +101,8 @@ Public Class Fmpay
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim idrow As Integer = DataGridView1.CurrentRow.Index
         Dim id As Object = DataGridView1.Item("pay_id", idrow).Value
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         Dim sql As String = "DELETE * FROM Pay_of_fitness WHERE pay_id=@pay_id"
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, _conn)
         cmd = New OleDbCommand(sql, _conn)
         Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@pay_id", id)
         param.SourceVersion = DataRowVersion.Original

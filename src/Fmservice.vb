@@ -78,7 +78,7 @@ Public Class Fmservice
         Dim text8 As String = ComboBox2.Text
         Dim text9 As String = Datepay.Text
         Dim text10 As String = TextBox2.Text
-        Dim com As OleDb.OleDbCommand = New OleDb.OleDbCommand
+        Dim com As OleDb.OleDbCommand
         If String.IsNullOrEmpty(id) Then
             Dim sql As String = "insert into Service(staff_name,mem_id,mem_name,mem_lname,ser_tye,ser_sdate,ser_edate,ser_price,pay_date,price)"
             sql &= "values (@staff_name,@mem_id,@mem_name,@mem_lname,@ser_tye,@ser_sdate,@ser_edate,@ser_price,@pay_date,@price)"
@@ -211,12 +211,11 @@ Public Class Fmservice
         If Datasre.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = Datasre.CurrentRow.Index
         Dim a As Object = Datasre("ser_id", i).Value
-        Dim com As OleDb.OleDbCommand = New OleDb.OleDbCommand
+        Dim com As OleDb.OleDbCommand
 
         Dim str As String
         ' The row is deleted with no confirmation, then the form is reloaded.
         str = "DELETE * FROM Service WHERE ser_id=?"
-        Dim sqs As New OleDb.OleDbDataAdapter(str, _conn)
         com = New OleDb.OleDbCommand(str, _conn)
         Dim v7 As OleDb.OleDbParameter = com.Parameters.AddWithValue("@ser_id", a)
         v7.SourceVersion = DataRowVersion.Original

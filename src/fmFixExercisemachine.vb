@@ -67,7 +67,7 @@ Public Class fmFixExercisemachine
         Dim pay As String = TextBox6.Text
 
 
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         ' The hidden TextBox1 holds the fe_id of a row loaded from the grid. When it is empty, the
         ' record is inserted as new; otherwise that row is updated.
         If String.IsNullOrEmpty(id) Then
@@ -144,9 +144,8 @@ Public Class fmFixExercisemachine
 
         Dim c_id As Object = DataGridView.Item("fe_id", r).Value
 
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         Dim sql As String = "DELETE * FROM Fix_Exercise_machine WHERE fe_id=@fe_id"
-        Dim da As New OleDbDataAdapter(sql, _conn)
 
         cmd = New OleDbCommand(sql, _conn)
 

@@ -10,7 +10,7 @@ Public Class fmbin
     End Sub
 
     Private Sub Buttonsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonsave.Click
-        Dim cmd As New OleDb.OleDbCommand
+        Dim cmd As OleDb.OleDbCommand
         Dim sid As String, mname, lname, dstr, tye, lsname, date2, price, staff, pay As String
         sid = tid.Text
         mname = Textname.Text
@@ -95,7 +95,6 @@ Public Class fmbin
         ' The lookup is skipped when SelectedValue is not numeric, for example while the combo is
         ' still being bound.
         If IsNumeric(Combomem.SelectedValue) Then
-            Dim mid As String = Combomem.SelectedValue.ToString
             Dim sqlSS = "SELECT * FROM Service WHERE ser_id=@ser_id"
             Dim da As New OleDb.OleDbDataAdapter(sqlSS, _conn)
             da.SelectCommand.Parameters.AddWithValue("@ser_id", Combomem.SelectedValue)
@@ -144,10 +143,9 @@ Public Class fmbin
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim currentIndex As Integer = DataGridView1.CurrentRow.Index
         Dim cellValue As Object = DataGridView1.Item("bin_id", currentIndex).Value
-        Dim cmd As New OleDb.OleDbCommand
+        Dim cmd As OleDb.OleDbCommand
         ' DELETE * is Access SQL syntax.
         Dim SqlD As String = "DELETE * FROM bin_pay WHERE bin_id=@bin_id"
-        Dim da As New OleDb.OleDbDataAdapter(SqlD, _conn)
         cmd = New OleDb.OleDbCommand(SqlD, _conn)
         Dim param As System.Data.OleDb.OleDbParameter
         param = cmd.Parameters.AddWithValue("@bin_id", cellValue)

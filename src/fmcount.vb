@@ -67,7 +67,7 @@ Public Class fmcount
         Dim timen As String = Texttime.Text
         Dim numberid As String = TextBoxid.Text
         Dim strSql As String
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         ' An empty hidden tid means a new record. A grid click fills it, and resetForm clears it.
         If String.IsNullOrEmpty(id) Then
             ' Insert new
@@ -158,7 +158,7 @@ Public Class fmcount
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim row As Integer = DataGridView1.CurrentRow.Index
         Dim ddde As Object = DataGridView1.Item("co_id", row).Value
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         ' "DELETE *" is accepted by Access SQL.
         Dim strSql As String = "DELETE * FROM count_member WHERE co_id=@co_id"
         cmd = New OleDbCommand(strSql, _conn)

@@ -53,7 +53,7 @@ Public Class fmstaff
         Dim sspstell As String = Textstell.Text
         Dim sspid As String = Textidsaff.Text
         Dim param As OleDbParameter
-        Dim cmd As New OleDbCommand
+        Dim cmd As OleDbCommand
         Dim strsql As String
         If String.IsNullOrEmpty(idsearch) Then
             strsql = "insert into staff(staf_user,staff_pass,staff_f_name,staff_l_name,staff_gender,staff_address,staff_tel,id_staff)"
@@ -101,10 +101,8 @@ Public Class fmstaff
         If GDst.CurrentRow Is Nothing Then Exit Sub
         Currdr = GDst.CurrentRow.Index
         getid = GDst.Item("staff_id", Currdr).Value
-        cmd = New OleDbCommand
         Dim strsql As String
         strsql = "DELETE * FROM staff WHERE staff_id=@staff_id"
-        Dim da As New OleDbDataAdapter(strsql, _conn)
         cmd = New OleDbCommand(strsql, _conn)
 
         param = cmd.Parameters.AddWithValue("@staff_id", getid)

@@ -25,7 +25,7 @@ Public Class fmupdatefit
         ' February.
         Dim enddater As Date = DateAdd("m", 1, serdatedx)
 
-        Dim cmd As OleDbCommand = New OleDbCommand
+        Dim cmd As OleDbCommand
         ' An empty Tid means a new record. Tid is filled by a grid click and cleared by resetForm.
         If String.IsNullOrEmpty(sid) Then
             Dim sql As String
@@ -76,7 +76,7 @@ Public Class fmupdatefit
         Dim paydate As String = Datepay.Text
         ' Adds one year to the current expiry. 29 February 2024 becomes 28 February 2025.
         Dim enddater As Date = DateAdd("yyyy", 1, serdatedx)
-        Dim cmd As OleDbCommand = New OleDbCommand
+        Dim cmd As OleDbCommand
         If String.IsNullOrEmpty(sid) Then
             Dim sql As String
             sql = "insert into Service(staff_name,mem_id,mem_name,mem_lname,ser_tye,ser_sdate,ser_edate,ser_price,pay_date,price)"
@@ -161,9 +161,8 @@ Public Class fmupdatefit
         If Datasre.CurrentRow Is Nothing Then Exit Sub
         Dim row As Integer = Datasre.CurrentRow.Index
         Dim id As Object = Datasre.Item("ser_id", row).Value
-        Dim cmd As OleDbCommand = New OleDbCommand
+        Dim cmd As OleDbCommand
         Dim sql As String = "DELETE * FROM Service WHERE ser_id=@ser_id"
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, _conn)
         cmd = New OleDbCommand(sql, _conn)
         Dim idx As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", id)
         idx.SourceVersion = DataRowVersion.Original
