@@ -37,29 +37,29 @@ Public Class FmExercise
         Dim exre_id As String = Me.Textexid.Text
 
 
-        Dim sql As OleDbCommand
+        Dim cmd As OleDbCommand
 
         ' Texteid is hidden and only filled from a grid row, so an empty value means a new record
         ' and anything else updates that ex_id.
         If String.IsNullOrEmpty(ex_id) Then
             Dim addQuery As String = "insert into Exercisemachine(ex_name,ex_status,ex_imdate,exre_id)"
             addQuery += "values (@ex_name,@ex_status,@ex_imdate,@exre_id)"
-            sql = New OleDbCommand(addQuery, _conn)
+            cmd = New OleDbCommand(addQuery, _conn)
         Else
             Dim updateQuery As String = "UPDATE Exercisemachine SET ex_name=@ex_name,ex_status=@ex_status,ex_imdate=@ex_imdate,exre_id=@exre_id"
             updateQuery += " WHERE ex_id=@ex_id"
-            sql = New OleDbCommand(updateQuery, _conn)
+            cmd = New OleDbCommand(updateQuery, _conn)
         End If
 
-        sql.Parameters.AddWithValue("@ex_name", ex_name)
-        sql.Parameters.AddWithValue("@ex_status", ex_status)
-        sql.Parameters.AddWithValue("@ex_imdate", ex_imdate)
-        sql.Parameters.AddWithValue("@exre_id", exre_id)
+        cmd.Parameters.AddWithValue("@ex_name", ex_name)
+        cmd.Parameters.AddWithValue("@ex_status", ex_status)
+        cmd.Parameters.AddWithValue("@ex_imdate", ex_imdate)
+        cmd.Parameters.AddWithValue("@exre_id", exre_id)
         ' OleDb matches parameters by position, not name, so values must be added in the order
         ' their placeholders appear; ex_id goes last because WHERE ex_id comes last in the UPDATE.
-        Dim oldparam As OleDb.OleDbParameter = sql.Parameters.AddWithValue("@ex_id ", ex_id)
-        oldparam.SourceVersion = DataRowVersion.Original
-        sql.ExecuteNonQuery()
+        Dim param As OleDb.OleDbParameter = cmd.Parameters.AddWithValue("@ex_id ", ex_id)
+        param.SourceVersion = DataRowVersion.Original
+        cmd.ExecuteNonQuery()
 
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
 
@@ -107,14 +107,14 @@ Public Class FmExercise
         Dim i As Integer = Me.Dex.CurrentRow.Index
         Dim ex_id As Object = Me.Dex.Item("ex_id", i).Value
 
-        Dim sql As OleDbCommand
+        Dim cmd As OleDbCommand
         Dim delQuery As String = "DELETE * FROM Exercisemachine WHERE ex_id=@ex_id"
 
 
-        sql = New OleDbCommand(delQuery, _conn)
-        Dim oldparam As OleDb.OleDbParameter = sql.Parameters.AddWithValue("ex_id", ex_id)
-        oldparam.SourceVersion = DataRowVersion.Original
-        sql.ExecuteNonQuery()
+        cmd = New OleDbCommand(delQuery, _conn)
+        Dim param As OleDb.OleDbParameter = cmd.Parameters.AddWithValue("ex_id", ex_id)
+        param.SourceVersion = DataRowVersion.Original
+        cmd.ExecuteNonQuery()
         FmExercise_Load(Me, New EventArgs())
     End Sub
 

@@ -12,10 +12,10 @@ Public Class Fmlogin
         Dim inputuser As String = Textues.Text.Trim()
         Dim userpassword As String = Textpass.Text.Trim()
         Dim sql As String = "SELECT * FROM Owner WHERE owner_user=?"
-        Dim conn As New OleDbDataAdapter(sql, _conn)
-        conn.SelectCommand.Parameters.AddWithValue("?", inputuser)
+        Dim da As New OleDbDataAdapter(sql, _conn)
+        da.SelectCommand.Parameters.AddWithValue("?", inputuser)
         Dim dt As New DataTable
-        conn.Fill(dt)
+        da.Fill(dt)
         keepPassword(dt, "owner_pass", userpassword)
         If dt.Rows.Count > 0 Then
             usertype = "onwer"
@@ -26,10 +26,10 @@ Public Class Fmlogin
             Me.Hide()
         Else
             sql = "SELECT * FROM staff WHERE staf_user=?"
-            conn = New OleDbDataAdapter(sql, _conn)
-            conn.SelectCommand.Parameters.AddWithValue("?", inputuser)
+            da = New OleDbDataAdapter(sql, _conn)
+            da.SelectCommand.Parameters.AddWithValue("?", inputuser)
             dt = New DataTable
-            conn.Fill(dt)
+            da.Fill(dt)
             keepPassword(dt, "staff_pass", userpassword)
             If dt.Rows.Count > 0 Then
                 usertype = "staff"

@@ -113,10 +113,10 @@ Public Class Fmmember
         If Dmem.CurrentRow Is Nothing Then Exit Sub
         Dim line_number As Integer
         line_number = Dmem.CurrentRow.Index
-        Dim idcategory = Dmem.Item("mem_id", line_number).Value
+        Dim id = Dmem.Item("mem_id", line_number).Value
         Dim sql As String = "SELECT * FROM member WHERE mem_id=@mem_id"
         Dim da As New OleDbDataAdapter(sql, _conn)
-        da.SelectCommand.Parameters.AddWithValue("@mem_id", idcategory)
+        da.SelectCommand.Parameters.AddWithValue("@mem_id", id)
         Dim dt As New DataTable()
         da.Fill(dt)
         ' If the row is gone, the fields keep whatever they showed before. A NULL column makes its
@@ -143,11 +143,11 @@ Public Class Fmmember
         If Dmem.CurrentRow Is Nothing Then Exit Sub
         Dim line_number As Integer
         line_number = Dmem.CurrentRow.Index
-        Dim idcategory = Dmem.Item("mem_id", line_number).Value
+        Dim id = Dmem.Item("mem_id", line_number).Value
         Dim cmd As OleDbCommand
         Dim sql As String = "DELETE * FROM member WHERE mem_id=@mem_id"
         cmd = New OleDbCommand(sql, _conn)
-        With cmd.Parameters.AddWithValue("@mem_id", (idcategory))
+        With cmd.Parameters.AddWithValue("@mem_id", id)
             .SourceVersion = DataRowVersion.Original
         End With
         cmd.ExecuteNonQuery()

@@ -48,8 +48,8 @@ Public Class Fmowner
         cmd.Parameters.AddWithValue("@owner_pass", hashPassword(owner_pass))
         cmd.Parameters.AddWithValue("@owner_f_name", owner_f_name)
         cmd.Parameters.AddWithValue("@owner_l_name", owner_l_name)
-        Dim User_ID As OleDbParameter = cmd.Parameters.AddWithValue("@owner_id", owner_id)
-        User_ID.SourceVersion = DataRowVersion.Original
+        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@owner_id", owner_id)
+        param.SourceVersion = DataRowVersion.Original
 
         cmd.ExecuteNonQuery()
 
@@ -105,8 +105,8 @@ Public Class Fmowner
 
         Dim sql As String = "DELETE * FROM Owner WHERE owner_id=@owner_id"
         cmd = New OleDbCommand(sql, _conn)
-        Dim intUserID As OleDbParameter = cmd.Parameters.AddWithValue("@owner_id", owner_id)
-        intUserID.SourceVersion = DataRowVersion.Original
+        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@owner_id", owner_id)
+        param.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
 
 

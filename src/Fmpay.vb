@@ -14,10 +14,10 @@ Public Class Fmpay
     End Sub
 
     Private Sub saves_Click(sender As Object, e As EventArgs) Handles saves.Click
-        Dim idd As String = TextBox5.Text
+        Dim id As String = TextBox5.Text
         ' TextBox2 is a ComboBox bound to the staff table, so Text is the displayed staff_f_name,
         ' not staff_id.
-        Dim sid As String = TextBox2.Text
+        Dim staffname As String = TextBox2.Text
         Dim fnam As String = TextBox3.Text
         ' The picker's formatted display text is what gets stored as pay_date.
         Dim dat As String = DateTimePicker1.Text
@@ -25,7 +25,7 @@ Public Class Fmpay
         Dim cmd As OleDbCommand
         ' An empty hidden TextBox5 means a new payment, so the row is inserted; otherwise the row
         ' with that pay_id is updated.
-        If String.IsNullOrEmpty(idd) Then
+        If String.IsNullOrEmpty(id) Then
             Dim sql As String = "insert into Pay_of_fitness(staff_mane,mem_mane,pay_date,pay_price)"
             sql += "values (@staff_mane,@mem_mane,@pay_date,@pay_price)"
             cmd = New OleDbCommand(sql, _conn)
@@ -34,13 +34,13 @@ Public Class Fmpay
             sql += " WHERE pay_id=@pay_id"
             cmd = New OleDbCommand(sql, _conn)
         End If
-        cmd.Parameters.AddWithValue("@staff_mane", sid)
+        cmd.Parameters.AddWithValue("@staff_mane", staffname)
         cmd.Parameters.AddWithValue("@mem_mane", fnam)
         cmd.Parameters.AddWithValue("@pay_date", dat)
         cmd.Parameters.AddWithValue("@pay_price", pri)
         ' OLE DB binds parameters by position, not by name, so @pay_id must stay last to match the
         ' placeholder in the UPDATE's WHERE clause.
-        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@pay_id", idd)
+        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@pay_id", id)
         param.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -81,9 +81,9 @@ Public Class Fmpay
             sql = sql + " and year(pay_date) = '" & (Val(year) - 543) & "'"
         End If
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(sql, _conn)
-        Dim ds As DataTable = New DataTable
-        da.Fill(ds)
-        DataGridView1.DataSource = ds
+        Dim dt As DataTable = New DataTable
+        da.Fill(dt)
+        DataGridView1.DataSource = dt
     End Sub
 
 

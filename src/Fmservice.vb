@@ -31,15 +31,15 @@ Public Class Fmservice
         If Not String.IsNullOrEmpty(keyword) Then
             str &= " and (mem_name like ? or mem_id like ?) "
         End If
-        Dim com As New OleDb.OleDbDataAdapter(str, _conn)
+        Dim da As New OleDb.OleDbDataAdapter(str, _conn)
         If Not String.IsNullOrEmpty(keyword) Then
             ' The two ? marks are filled in this order, mem_name then mem_id; a keyword of 12
             ' becomes %12%, a contains match on either column.
-            com.SelectCommand.Parameters.AddWithValue("@mem_name", "%" & keyword & "%")
-            com.SelectCommand.Parameters.AddWithValue("@mem_id", "%" & keyword & "%")
+            da.SelectCommand.Parameters.AddWithValue("@mem_name", "%" & keyword & "%")
+            da.SelectCommand.Parameters.AddWithValue("@mem_id", "%" & keyword & "%")
         End If
         Dim dt As New DataTable
-        com.Fill(dt)
+        da.Fill(dt)
         Datasre.DataSource = dt
     End Sub
 
@@ -68,16 +68,16 @@ Public Class Fmservice
         Dim id As String = Tid.Text
         ' The saved values are the controls' display text, so Combostaff stores the staff_f_name
         ' shown, not the staff_id value.
-        Dim text1 As String = Combostaff.Text
-        Dim text2 As String = Combomember.Text
-        Dim text3 As String = TextBoxname.Text
-        Dim text4 As String = lmane.Text
-        Dim text5 As String = Combotye.Text
-        Dim text6 As String = Datesta.Text
-        Dim text7 As String = Dateend.Text
-        Dim text8 As String = ComboBox2.Text
-        Dim text9 As String = Datepay.Text
-        Dim text10 As String = TextBox2.Text
+        Dim staffname As String = Combostaff.Text
+        Dim memid As String = Combomember.Text
+        Dim mname As String = TextBoxname.Text
+        Dim mlname As String = lmane.Text
+        Dim sertype As String = Combotye.Text
+        Dim startdate As String = Datesta.Text
+        Dim enddate As String = Dateend.Text
+        Dim serprice As String = ComboBox2.Text
+        Dim paydate As String = Datepay.Text
+        Dim price As String = TextBox2.Text
         Dim com As OleDb.OleDbCommand
         If String.IsNullOrEmpty(id) Then
             Dim sql As String = "insert into Service(staff_name,mem_id,mem_name,mem_lname,ser_tye,ser_sdate,ser_edate,ser_price,pay_date,price)"
@@ -88,21 +88,21 @@ Public Class Fmservice
             sql &= " WHERE ser_id=@ser_id"
             com = New OleDb.OleDbCommand(sql, _conn)
         End If
-        com.Parameters.AddWithValue("@staff_name", text1)
-        com.Parameters.AddWithValue("@mem_id", text2)
-        com.Parameters.AddWithValue("@mem_name", text3)
-        com.Parameters.AddWithValue("@mem_lname", text4)
-        com.Parameters.AddWithValue("@ser_tye", text5)
-        com.Parameters.AddWithValue("@ser_sdate", text6)
-        com.Parameters.AddWithValue("@ser_edate", text7)
-        com.Parameters.AddWithValue("@ser_price", text8)
-        com.Parameters.AddWithValue("@pay_date", text9)
-        com.Parameters.AddWithValue("@price", text10)
+        com.Parameters.AddWithValue("@staff_name", staffname)
+        com.Parameters.AddWithValue("@mem_id", memid)
+        com.Parameters.AddWithValue("@mem_name", mname)
+        com.Parameters.AddWithValue("@mem_lname", mlname)
+        com.Parameters.AddWithValue("@ser_tye", sertype)
+        com.Parameters.AddWithValue("@ser_sdate", startdate)
+        com.Parameters.AddWithValue("@ser_edate", enddate)
+        com.Parameters.AddWithValue("@ser_price", serprice)
+        com.Parameters.AddWithValue("@pay_date", paydate)
+        com.Parameters.AddWithValue("@price", price)
         ' OLE DB binds parameters by position, not by name, so the order of AddWithValue must
         ' follow the placeholders; @ser_id goes last because WHERE ser_id comes last in the
         ' UPDATE.
-        Dim p7 As OleDb.OleDbParameter = com.Parameters.AddWithValue("@ser_id", id)
-        p7.SourceVersion = DataRowVersion.Original
+        Dim param As OleDb.OleDbParameter = com.Parameters.AddWithValue("@ser_id", id)
+        param.SourceVersion = DataRowVersion.Original
         com.ExecuteNonQuery()
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
         ' Reloading runs the full load again, which clears the text boxes (Tid included) and lists
@@ -183,13 +183,13 @@ Public Class Fmservice
     Private Sub Datasre_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Datasre.CellClick
         ' CurrentRow is Nothing when the grid has no rows, so this throws on an empty grid.
         Dim i As Integer = Datasre.CurrentRow.Index
-        Dim a As Object = Datasre("ser_id", i).Value
+        Dim id As Object = Datasre("ser_id", i).Value
         Dim str As String
         str = "SELECT * FROM Service WHERE ser_id=?"
-        Dim com As New OleDb.OleDbDataAdapter(str, _conn)
-        com.SelectCommand.Parameters.AddWithValue("@ser_id", a)
+        Dim da As New OleDb.OleDbDataAdapter(str, _conn)
+        da.SelectCommand.Parameters.AddWithValue("@ser_id", id)
         Dim dt As New DataTable
-        com.Fill(dt)
+        da.Fill(dt)
         ' Assigning a null column value to a Text property raises an exception, so every listed
         ' column must hold a value.
         If dt.Rows.Count > 0 Then
@@ -210,15 +210,15 @@ Public Class Fmservice
     Private Sub Buttonremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonremove.Click
         If Datasre.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = Datasre.CurrentRow.Index
-        Dim a As Object = Datasre("ser_id", i).Value
+        Dim id As Object = Datasre("ser_id", i).Value
         Dim com As OleDb.OleDbCommand
 
         Dim str As String
         ' The row is deleted with no confirmation, then the form is reloaded.
         str = "DELETE * FROM Service WHERE ser_id=?"
         com = New OleDb.OleDbCommand(str, _conn)
-        Dim v7 As OleDb.OleDbParameter = com.Parameters.AddWithValue("@ser_id", a)
-        v7.SourceVersion = DataRowVersion.Original
+        Dim param As OleDb.OleDbParameter = com.Parameters.AddWithValue("@ser_id", id)
+        param.SourceVersion = DataRowVersion.Original
         com.ExecuteNonQuery()
         Fmservice_Load(Me, New EventArgs)
     End Sub
@@ -227,9 +227,9 @@ Public Class Fmservice
         Dim str As String
         ' Unlike the load, this lists all rows without rebuilding the staff and member lists.
         str = "SELECT * FROM Service"
-        Dim com As New OleDb.OleDbDataAdapter(str, _conn)
+        Dim da As New OleDb.OleDbDataAdapter(str, _conn)
         Dim dt As New DataTable
-        com.Fill(dt)
+        da.Fill(dt)
         Datasre.DataSource = dt
         resetForm()
     End Sub
@@ -245,10 +245,10 @@ Public Class Fmservice
         ' only a numeric value is put into the query text.
         If IsNumeric(Combomember.SelectedValue) Then
             Dim id As String = Combomember.SelectedValue.ToString()
-            Dim sqs As String = "SELECT * FROM member WHERE mem_id=" & id & "  "
-            Dim com As New OleDb.OleDbDataAdapter(sqs, _conn)
+            Dim sql As String = "SELECT * FROM member WHERE mem_id=" & id & "  "
+            Dim da As New OleDb.OleDbDataAdapter(sql, _conn)
             Dim dt As New DataTable
-            com.Fill(dt)
+            da.Fill(dt)
             If dt.Rows.Count > 0 Then
                 TextBoxname.Text = dt.Rows(0).Item("mem_f_name")
                 lmane.Text = dt.Rows(0).Item("mem_l_name")

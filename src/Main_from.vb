@@ -67,10 +67,10 @@ Public Class Main_from
     End Sub
 
     Private Sub resetForm()
-        Dim frm As Control
-        For Each frm In Me.Dmem.Controls
-            If TypeOf frm Is TextBox Then
-                frm.Text = Nothing
+        Dim ctrl As Control
+        For Each ctrl In Me.Dmem.Controls
+            If TypeOf ctrl Is TextBox Then
+                ctrl.Text = Nothing
             End If
         Next
     End Sub

@@ -101,10 +101,10 @@ Public Class fmcount
     End Sub
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Dim row As Integer = DataGridView1.CurrentRow.Index
-        Dim idss As Object = DataGridView1.Item("co_id", row).Value
+        Dim id As Object = DataGridView1.Item("co_id", row).Value
         Dim strSql As String = "SELECT * FROM count_member WHERE co_id=@co_id"
         Dim da As New OleDb.OleDbDataAdapter(strSql, _conn)
-        da.SelectCommand.Parameters.AddWithValue("@co_id", idss)
+        da.SelectCommand.Parameters.AddWithValue("@co_id", id)
         Dim dt As New DataTable()
         da.Fill(dt)
         If (dt.Rows.Count > 0) Then
@@ -157,12 +157,12 @@ Public Class fmcount
     Private Sub Buttonremove_Click(sender As Object, e As EventArgs) Handles Buttonremove.Click
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim row As Integer = DataGridView1.CurrentRow.Index
-        Dim ddde As Object = DataGridView1.Item("co_id", row).Value
+        Dim id As Object = DataGridView1.Item("co_id", row).Value
         Dim cmd As OleDbCommand
         ' "DELETE *" is accepted by Access SQL.
         Dim strSql As String = "DELETE * FROM count_member WHERE co_id=@co_id"
         cmd = New OleDbCommand(strSql, _conn)
-        Dim paramco_id As OleDbParameter = cmd.Parameters.AddWithValue("@co_id", ddde)
+        Dim paramco_id As OleDbParameter = cmd.Parameters.AddWithValue("@co_id", id)
         paramco_id.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
         fmcount_Load(Me, New EventArgs)

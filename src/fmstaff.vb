@@ -42,20 +42,20 @@ Public Class fmstaff
 
     Private Sub saves2_Click(sender As Object, e As EventArgs) Handles saves2.Click
 
-        Dim idsearch As String
-        idsearch = Texts_id.Text
+        Dim id As String
+        id = Texts_id.Text
         Dim suser As String = Texts_user.Text
         Dim spass As String = Texts_pass.Text
         Dim sname As String = Textsname.Text
         Dim slname As String = Textslname.Text
         Dim sgender As String = Combogen.Text
         Dim saddress As String = Textsaddress.Text
-        Dim sspstell As String = Textstell.Text
-        Dim sspid As String = Textidsaff.Text
+        Dim stel As String = Textstell.Text
+        Dim sidstaff As String = Textidsaff.Text
         Dim param As OleDbParameter
         Dim cmd As OleDbCommand
         Dim strsql As String
-        If String.IsNullOrEmpty(idsearch) Then
+        If String.IsNullOrEmpty(id) Then
             strsql = "insert into staff(staf_user,staff_pass,staff_f_name,staff_l_name,staff_gender,staff_address,staff_tel,id_staff)"
             strsql += "values (@staf_user,@staff_pass,@staff_f_name,@staff_l_name,@staff_gender,@staff_address,@staff_tel,@id_staff)"
             cmd = New OleDbCommand(strsql, _conn)
@@ -71,9 +71,9 @@ Public Class fmstaff
         cmd.Parameters.AddWithValue("@staff_l_name", slname)
         cmd.Parameters.AddWithValue("@staff_gender", sgender)
         cmd.Parameters.AddWithValue("@staff_address", saddress)
-        cmd.Parameters.AddWithValue("@staff_tel", sspstell)
-        cmd.Parameters.AddWithValue("@id_staff", sspid)
-        param = cmd.Parameters.AddWithValue("@staff_id", idsearch)
+        cmd.Parameters.AddWithValue("@staff_tel", stel)
+        cmd.Parameters.AddWithValue("@id_staff", sidstaff)
+        param = cmd.Parameters.AddWithValue("@staff_id", id)
         param.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)

@@ -8,22 +8,22 @@ Public Class fmupdatefit
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim sid As String = Tid.Text
-        Dim ss As String = Combostaff.Text
+        Dim staffname As String = Combostaff.Text
         Dim mid As String = Combomember.Text
         Dim mname As String = TextBoxname.Text
         Dim mlname As String = lmane.Text
         Dim serdated As String = Datesta.Text
-        Dim serdatedx As Date = TextBoxup.Value
+        Dim expiry As Date = TextBoxup.Value
         ' The type and both fee values come from hidden labels, not from the loaded record.
         ' Changing the monthly fees means editing the Text of Label9 and Label12.
         Dim ser_typex As String = Label4.Text
-        Dim paysucces As String = Label9.Text
-        Dim serdatec As String = Label12.Text
+        Dim price As String = Label9.Text
+        Dim serprice As String = Label12.Text
         Dim paydate As String = Datepay.Text
         ' The new expiry is one month after the current expiry in TextBoxup, not after the start
         ' date. DateAdd keeps the result inside the target month, so 31 January becomes 28 or 29
         ' February.
-        Dim enddater As Date = DateAdd("m", 1, serdatedx)
+        Dim newexpiry As Date = DateAdd("m", 1, expiry)
 
         Dim cmd As OleDbCommand
         ' An empty Tid means a new record. Tid is filled by a grid click and cleared by resetForm.
@@ -40,7 +40,7 @@ Public Class fmupdatefit
 
         ' OLE DB binds parameters by position, not by name. The order they are added must match
         ' the placeholder order in the SQL, and @ser_id comes last to fill the WHERE clause.
-        cmd.Parameters.AddWithValue("@staff_name", ss)
+        cmd.Parameters.AddWithValue("@staff_name", staffname)
         cmd.Parameters.AddWithValue("@mem_id", mid)
         cmd.Parameters.AddWithValue("@mem_name", mname)
         cmd.Parameters.AddWithValue("@mem_lname", mlname)
@@ -48,12 +48,12 @@ Public Class fmupdatefit
         ' The start and payment dates are sent as the pickers' displayed text. Only the end date
         ' goes through dateInsql.
         cmd.Parameters.AddWithValue("@ser_sdate", serdated)
-        cmd.Parameters.AddWithValue("@ser_edate", dateInsql(enddater))
-        cmd.Parameters.AddWithValue("@ser_price", serdatec)
+        cmd.Parameters.AddWithValue("@ser_edate", dateInsql(newexpiry))
+        cmd.Parameters.AddWithValue("@ser_price", serprice)
         cmd.Parameters.AddWithValue("@pay_date", paydate)
-        cmd.Parameters.AddWithValue("@price", paysucces)
-        Dim id As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", sid)
-        id.SourceVersion = DataRowVersion.Original
+        cmd.Parameters.AddWithValue("@price", price)
+        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", sid)
+        param.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
 
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -63,19 +63,19 @@ Public Class fmupdatefit
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim sid As String = Tid.Text
-        Dim ss As String = Combostaff.Text
+        Dim staffname As String = Combostaff.Text
         Dim mid As String = Combomember.Text
         Dim mname As String = TextBoxname.Text
         Dim mlname As String = lmane.Text
         Dim serdated As String = Datesta.Text
-        Dim serdatedx As Date = TextBoxup.Value
+        Dim expiry As Date = TextBoxup.Value
         ' The yearly values come from Label8, Label10 and Label13.
         Dim ser_typex As String = Label8.Text
-        Dim paysucces As String = Label10.Text
-        Dim serdatec As String = Label13.Text
+        Dim price As String = Label10.Text
+        Dim serprice As String = Label13.Text
         Dim paydate As String = Datepay.Text
         ' Adds one year to the current expiry. 29 February 2024 becomes 28 February 2025.
-        Dim enddater As Date = DateAdd("yyyy", 1, serdatedx)
+        Dim newexpiry As Date = DateAdd("yyyy", 1, expiry)
         Dim cmd As OleDbCommand
         If String.IsNullOrEmpty(sid) Then
             Dim sql As String
@@ -88,18 +88,18 @@ Public Class fmupdatefit
             cmd = New OleDbCommand(sql, _conn)
         End If
 
-        cmd.Parameters.AddWithValue("@staff_name", ss)
+        cmd.Parameters.AddWithValue("@staff_name", staffname)
         cmd.Parameters.AddWithValue("@mem_id", mid)
         cmd.Parameters.AddWithValue("@mem_name", mname)
         cmd.Parameters.AddWithValue("@mem_lname", mlname)
         cmd.Parameters.AddWithValue("@ser_tye", ser_typex)
         cmd.Parameters.AddWithValue("@ser_sdate", serdated)
-        cmd.Parameters.AddWithValue("@ser_edate", dateInsql(enddater))
-        cmd.Parameters.AddWithValue("@ser_price", serdatec)
+        cmd.Parameters.AddWithValue("@ser_edate", dateInsql(newexpiry))
+        cmd.Parameters.AddWithValue("@ser_price", serprice)
         cmd.Parameters.AddWithValue("@pay_date", paydate)
-        cmd.Parameters.AddWithValue("@price", paysucces)
-        Dim id As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", sid)
-        id.SourceVersion = DataRowVersion.Original
+        cmd.Parameters.AddWithValue("@price", price)
+        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", sid)
+        param.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
 
         MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -164,8 +164,8 @@ Public Class fmupdatefit
         Dim cmd As OleDbCommand
         Dim sql As String = "DELETE * FROM Service WHERE ser_id=@ser_id"
         cmd = New OleDbCommand(sql, _conn)
-        Dim idx As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", id)
-        idx.SourceVersion = DataRowVersion.Original
+        Dim param As OleDbParameter = cmd.Parameters.AddWithValue("@ser_id", id)
+        param.SourceVersion = DataRowVersion.Original
         cmd.ExecuteNonQuery()
 
         MessageBox.Show("ลบข้อมูลเรียบร้อยแล้ว", "ยืนยันข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.None)

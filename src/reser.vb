@@ -46,9 +46,9 @@ Public Class reser
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim tex As String = Textsracrh.Text.Trim()
+        Dim keyword As String = Textsracrh.Text.Trim()
         Dim tyes As String = ComboBox1.Text.Trim()
-        searchdata(tex, tyes)
+        searchdata(keyword, tyes)
     End Sub
 
     Private Sub ReportViewer1_Load(sender As Object, e As EventArgs) Handles ReportViewer1.Load
